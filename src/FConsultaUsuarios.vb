@@ -8,7 +8,7 @@ Public Class FConsultaUsuarios
         My.Settings.ChangeConnectionString = cadena
     End Sub
 
-    Private Sub CargafACULTAD(ByVal facultad As String, ByVal grupo As String)
+    Private Sub CargaFacultad(ByVal facultad As String, ByVal grupo As String)
         If (facultad <> "" AndAlso grupo <> "") Then
             Me.XUsuariosxGrupoTableAdapter.Fill(Me.DataSet.XUsuariosxGrupo, CDec(grupo), facultad)
         End If
